@@ -653,3 +653,105 @@ Public Class InventoryDataSet
         End Property
     End Class
 End Class
+
+Namespace InventoryDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class InventoryTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.Mono.Data.Sqlite.SqliteDataAdapter
+        
+        Private _connection As Global.Mono.Data.Sqlite.SqliteConnection
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.Mono.Data.Sqlite.SqliteDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend ReadOnly Property Connection() As Global.Mono.Data.Sqlite.SqliteConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter()
+            Me._adapter.SelectCommand = New Global.Mono.Data.Sqlite.SqliteCommand("SELECT ID, ItemNumber, Description, Units, InStock, Price FROM Inventory", Me.Connection)
+            Me._adapter.DeleteCommand = New Global.Mono.Data.Sqlite.SqliteCommand("DELETE FROM Inventory WHERE (ID = @Original_ID)", Me.Connection)
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Original_ID", Global.System.Data.DbType.Int32, 0, "ID", Global.System.Data.DataRowVersion.Original))
+            Me._adapter.InsertCommand = New Global.Mono.Data.Sqlite.SqliteCommand("INSERT INTO Inventory (ItemNumber, Description, Units, InStock, Price) VALUES (@ItemNumber, @Descrip"& _ 
+                "tion, @Units, @InStock, @Price); SELECT ID, ItemNumber, Description, Units, InStock, Price FROM Inventory WHERE (ID = last_insert_rowid())", Me.Connection)
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
+            Me._adapter.UpdateCommand = New Global.Mono.Data.Sqlite.SqliteCommand("UPDATE Inventory SET ItemNumber = @ItemNumber, Description = @Description, Units = @Units, InStock = @InStock, Pr"& _ 
+                "ice = @Price WHERE (ID = @Original_ID)", Me.Connection)
+            For Each command As Global.Mono.Data.Sqlite.SqliteCommand In New Global.Mono.Data.Sqlite.SqliteCommand() {Me._adapter.InsertCommand, Me._adapter.UpdateCommand}
+                command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@ItemNumber", Global.System.Data.DbType.String, 50, "ItemNumber"))
+                command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Description", Global.System.Data.DbType.String, 50, "Description"))
+                command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Units", Global.System.Data.DbType.String, 50, "Units"))
+                command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@InStock", Global.System.Data.DbType.Decimal, 0, "InStock"))
+                command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Price", Global.System.Data.DbType.Decimal, 0, "Price"))
+            Next
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Original_ID", Global.System.Data.DbType.Int32, 0, "ID", Global.System.Data.DataRowVersion.Original))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.Mono.Data.Sqlite.SqliteConnection()
+            Me._connection.ConnectionString = Global.EZInventory.My.MySettings.Default.InventoryConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As InventoryDataSet.InventoryDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataTable As InventoryDataSet.InventoryDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+        End Function
+    End Class
+End Namespace
