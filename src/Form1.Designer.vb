@@ -333,6 +333,7 @@ Partial Class Form1
         '
         'InventoryDataGridView
         '
+        Me.InventoryDataGridView.AllowUserToAddRows = False
         Me.InventoryDataGridView.AutoGenerateColumns = False
         Me.InventoryDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6})
         Me.InventoryDataGridView.DataSource = Me.InventoryBindingSource
@@ -478,6 +479,7 @@ Partial Class Form1
         '
         'InventoryDataGridView4
         '
+        Me.InventoryDataGridView4.AllowUserToAddRows = False
         Me.InventoryDataGridView4.AutoGenerateColumns = False
         Me.InventoryDataGridView4.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30})
         Me.InventoryDataGridView4.DataSource = Me.InventoryBindingSource
@@ -607,6 +609,7 @@ Partial Class Form1
         '
         'InventoryDataGridView1
         '
+        Me.InventoryDataGridView1.AllowUserToAddRows = False
         Me.InventoryDataGridView1.AutoGenerateColumns = False
         Me.InventoryDataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12})
         Me.InventoryDataGridView1.DataSource = Me.InventoryBindingSource
@@ -736,6 +739,7 @@ Partial Class Form1
         '
         'InventoryDataGridView2
         '
+        Me.InventoryDataGridView2.AllowUserToAddRows = False
         Me.InventoryDataGridView2.AutoGenerateColumns = False
         Me.InventoryDataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18})
         Me.InventoryDataGridView2.DataSource = Me.InventoryBindingSource

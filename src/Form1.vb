@@ -30,6 +30,8 @@ Public Class Form1
 
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.InventoryBindingSource.AddNew()
+        ' Mono's BindingSource.AddNew leaves Position where it was, so the new row is made current here.
+        Me.InventoryBindingSource.MoveLast()
 
     End Sub
 
@@ -39,6 +41,8 @@ Public Class Form1
         Me.Validate()
         Me.InventoryBindingSource.EndEdit()
         Me.InventoryTableAdapter.Update(Me.InventoryDataSet.Inventory)
+        ' Mono's bindings miss the ID that the database gave the new row until they are reset.
+        Me.InventoryBindingSource.ResetBindings(False)
         MessageBox.Show("Saved", "Saved", MessageBoxButtons.OK)
 
     End Sub
