@@ -66,14 +66,13 @@ Friend Class FormDriver
         Return String.Join("|", Messages)
     End Function
 
-    Public Function Query(ByVal sql As String) As DataTable
+    ' The database's rows in ID order, each as its values joined by commas.
+    Public Function Rows() As String()
         Dim table As New DataTable()
-        Using connection As New SqliteConnection(EZInventory.My.MySettings.Default.InventoryConnectionString)
-            Using adapter As New SqliteDataAdapter(sql, connection)
-                adapter.Fill(table)
-            End Using
+        Using adapter As New SqliteDataAdapter("SELECT * FROM Inventory ORDER BY ID", EZInventory.My.MySettings.Default.InventoryConnectionString)
+            adapter.Fill(table)
         End Using
-        Return table
+        Return table.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(",", r.ItemArray)).ToArray()
     End Function
 
     Public Sub Execute(ByVal sql As String, ByVal ParamArray values As Object())

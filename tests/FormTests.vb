@@ -6,14 +6,11 @@ Public Class FormTests
         New Object() {"B-200", "Washers", "bag", 30D, 1.25D},
         New Object() {"C-300", "Wood glue", "bottle", 5D, 7.99D}}
 
-    Private Shared Function Cells(ByVal row As DataRow) As String
-        Return String.Join(",", row.ItemArray)
-    End Function
-
     <Fact>
     Public Sub StartStoresTrialDateAndListsInventory()
         Using driver As New FormDriver(Items)
             driver.Open()
+            EZInventory.My.MySettings.Default.Reload()
             Assert.Equal(Now.Date.ToShortDateString, EZInventory.My.MySettings.Default.CreationDate)
             Dim grid As DataGridView = driver.Find(Of DataGridView)("InventoryDataGridView")
             Assert.Equal({"A-100", "B-200", "C-300"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)))
@@ -46,7 +43,7 @@ Public Class FormTests
     Public Sub AddItemSavesItAndShowsTheDatabaseID()
         Using driver As New FormDriver(Items)
             ' The database goes on from ID 4, the form's own count from 3.
-            driver.Execute("DELETE FROM Inventory WHERE ID = 3")
+            driver.Execute("DELETE FROM Inventory WHERE ID = @0", 3)
             driver.Open()
             driver.Click("Button2")
             driver.Type("ItemNumberTextBox", "D-400")
@@ -55,7 +52,7 @@ Public Class FormTests
             driver.Type("InStockTextBox", "8")
             driver.Type("PriceTextBox", "3.25")
             Assert.Equal("Saved", driver.Click("Button5"))
-            Assert.Equal("4,D-400,Sandpaper,pack,8,3.25", Cells(driver.Query("SELECT * FROM Inventory WHERE ID = 4").Rows(0)))
+            Assert.Equal("4,D-400,Sandpaper,pack,8,3.25", driver.Rows().Last())
             Assert.Equal("4", driver.Find(Of TextBox)("IDTextBox").Text)
         End Using
     End Sub
@@ -68,7 +65,7 @@ Public Class FormTests
             driver.Type("DescriptionTextBox1", "Lock washers")
             driver.Type("PriceTextBox1", "1.5")
             Assert.Equal("Changes Saved", driver.Click("Button1"))
-            Assert.Equal("2,B-200,Lock washers,bag,30,1.5", Cells(driver.Query("SELECT * FROM Inventory WHERE ID = 2").Rows(0)))
+            Assert.Equal("2,B-200,Lock washers,bag,30,1.5", driver.Rows()(1))
         End Using
     End Sub
 
@@ -78,7 +75,7 @@ Public Class FormTests
             driver.Open()
             driver.Pick("InventoryDataGridView2", 1)
             Assert.Equal("Deleted", driver.Click("Button3"))
-            Assert.Equal({"1", "3"}, driver.Query("SELECT ID FROM Inventory").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+            Assert.Equal({"1,A-100,Hex bolts,box,12,4.5", "3,C-300,Wood glue,bottle,5,7.99"}, driver.Rows())
         End Using
     End Sub
 
@@ -99,8 +96,7 @@ Public Class FormTests
             driver.Click("Button5")
             driver.Type("DescriptionTextBox1", "Sandpaper")
             Assert.Equal("Changes Saved", driver.Click("Button1"))
-            Assert.Equal("4,D-400,Sandpaper", Cells(driver.Query("SELECT ID, ItemNumber, Description FROM Inventory WHERE ID > 3").Rows(0)))
-            Assert.Equal(4, driver.Query("SELECT ID FROM Inventory").Rows.Count)
+            Assert.Equal({"4,D-400,Sandpaper,,,"}, driver.Rows().Skip(3))
         End Using
     End Sub
 
