@@ -62,14 +62,12 @@ Public Class Form1
         Dim myRow As DataRow = CType(Me.InventoryBindingSource.Current, DataRowView).Row
         Me.InventoryBindingSource.EndEdit()
         myRow.Delete()
+        ' Update accepts the deleted row alone, so unsaved edits to other rows stay to be saved.
         Me.InventoryTableAdapter.Update(myRow)
-        ' AcceptChanges covers the whole dataset, so unsaved edits to other rows are marked
-        ' unchanged as well.
-        Me.InventoryDataSet.AcceptChanges()
         MessageBox.Show("Deleted", "Delete", MessageBoxButtons.OK)
     End Sub
 
     Private Sub TabPage5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage5.Click
-        Me.ReportViewer1.Refresh()
+        Me.ReportViewer1.RefreshReport()
     End Sub
 End Class

@@ -70,12 +70,16 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub DeleteItemRemovesIt()
+    Public Sub DeleteItemRemovesItAndKeepsUnsavedEdits()
         Using driver As New FormDriver(Items)
             driver.Open()
+            driver.Pick("InventoryDataGridView1", 0)
+            driver.Type("DescriptionTextBox1", "Lag bolts")
             driver.Pick("InventoryDataGridView2", 1)
             Assert.Equal("Deleted", driver.Click("Button3"))
             Assert.Equal({"1,A-100,Hex bolts,box,12,4.5", "3,C-300,Wood glue,bottle,5,7.99"}, driver.Rows())
+            Assert.Equal("Changes Saved", driver.Click("Button1"))
+            Assert.Equal("1,A-100,Lag bolts,box,12,4.5", driver.Rows()(0))
         End Using
     End Sub
 
