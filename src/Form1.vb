@@ -28,7 +28,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.InventoryBindingSource.AddNew()
         ' Mono's BindingSource.AddNew leaves Position where it was, so the new row is made current here.
         Me.InventoryBindingSource.MoveLast()
