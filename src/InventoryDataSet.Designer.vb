@@ -740,8 +740,7 @@ Namespace InventoryDataSetTableAdapters
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
-            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            Return returnValue
+            Return Me.Adapter.Fill(dataTable)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
